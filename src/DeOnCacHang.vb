@@ -1,4 +1,10 @@
 Module DeOnCacHang
+    Public mChon_Hang, mLietMoto, mCSDT As Byte
+    Public mSoCH_Hang As Short
+    Public mXemLiet, DangLamBai As Boolean
+    Public mCauHoi(44) As Short
+    Public mTraLoi(44), mDapAn(599), mSoYTL(599) As Byte
+    Public mCauLiet(59) As Short
     ''' <summary>
     ''' Fixed practice sets, one table per class. The first index is the position in the set; the
     ''' second is the set number minus 1. B1 holds 20 sets of 30, B2 20 sets of 35, C 15 sets of 40
@@ -487,6 +493,82 @@ Module DeOnCacHang
         ' One split serves all 15 sets: rows 0–22, 23–36 and 37–44, adding up to 45, the full size
         ' of mDemp.
         DaoTTCauHoi(23, 14, 8)
+    End Sub
+    ''' <summary>
+    ''' Reads the answer key shipped beside the question images, one line a question: its number of
+    ''' options, then its correct option. Then fills both fixed lists and takes the first 60 entries
+    ''' of m600Canh as the critical questions.
+    ''' </summary>
+    Sub TaoDapAn()
+        Dim Dong() As String = IO.File.ReadAllLines(Application.StartupPath & "/Image/DapAn.txt")
+        Dim i As Short
+        For i = 0 To 599
+            mSoYTL(i) = Split(Dong(i))(0)
+            mDapAn(i) = Split(Dong(i))(1)
+        Next i
+        TaoSachCanh()
+        For i = 0 To 59
+            mCauLiet(i) = m600Canh(i)
+        Next i
+    End Sub
+    ''' <summary>
+    ''' Loads motorcycle practice test De of class Hang (1 A1 with 8 tests, 2 A2 with 16, 3 A3 with
+    ''' 18) into mCauHoi(0 to 24). Question j of test De is entry SoDe * j + De - 1 of the class's
+    ''' list, so the tests of a class share no question. No shuffle.
+    ''' </summary>
+    Sub TaoDeOnA(ByVal Hang As Byte, ByVal De As Byte)
+        Dim j, SoDe As Short
+        Select Case Hang
+            Case 1
+                SoDe = 8
+            Case 2
+                SoDe = 16
+            Case 3
+                SoDe = 18
+        End Select
+        For j = 0 To 24
+            If Hang = 1 Then
+                mCauHoi(j) = m200Canh(SoDe * j + De - 1)
+            Else
+                mCauHoi(j) = m600Canh(SoDe * j + De - 1)
+            End If
+        Next j
+    End Sub
+    ''' <summary>
+    ''' The random exams of the motorcycle classes: one of the class's practice tests.
+    ''' </summary>
+    Sub TaoDeSH_A1()
+        Randomize()
+        TaoDeOnA(1, Int(Rnd() * 8) + 1)
+    End Sub
+    Sub TaoDeSH_A2()
+        Randomize()
+        TaoDeOnA(2, Int(Rnd() * 16) + 1)
+    End Sub
+    Sub TaoDeSH_A3()
+        Randomize()
+        TaoDeOnA(3, Int(Rnd() * 18) + 1)
+    End Sub
+    ''' <summary>
+    ''' The random exam of a car class, Hang 1 B1, 2 B2, 3 C, 4 D: one of its fixed sets, loaded and
+    ''' shuffled by BoDeX.
+    ''' </summary>
+    Sub TaoDeThiCacHang(ByVal Hang As Byte)
+        Randomize()
+        Select Case Hang
+            Case 1
+                TaoBoDeOn_B1()
+                BoDeB1(Int(Rnd() * 20) + 1)
+            Case 2
+                TaoBoDeOn_B2()
+                BoDeB2(Int(Rnd() * 20) + 1)
+            Case 3
+                TaoBoDeOn_C()
+                BoDeC(Int(Rnd() * 15) + 1)
+            Case 4
+                TaoBoDeOn_D()
+                BoDeD(Int(Rnd() * 15) + 1)
+        End Select
     End Sub
     ''' <summary>
     ''' Fills the 20 B1 sets. Most entries follow 20 * row + set number; for example, row 13 of set

@@ -110,8 +110,8 @@ Public Class Frm_NhapSBD
 
     Private Sub Frm_NhapSBD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim ThuMuc As String
-        ' The trailing backslash lets the logo paths be joined directly.
-        ThuMuc = Application.StartupPath & "\"
+        ' The trailing slash lets the logo paths be joined directly.
+        ThuMuc = Application.StartupPath & "/"
 
         ' Centres 1, 7 and 8 keep the header set in the designer; any value not listed, including
         ' 0, takes the Else branch.
@@ -126,7 +126,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.Green
                 Label3.Text = "MÀU HOA ĐỎ"
                 Label3.ForeColor = Color.Red
-                PictureBox1.Load(ThuMuc & "IMAGE\Logo JALSAVEL.jpg")
+                PictureBox1.Load(ThuMuc & "Image/Logo JALSAVEL.jpg")
                 ' PictureBox3 sits at the same place as Label3 (160, 50) and covers it, so centre
                 ' 2 shows an image in place of the text name.
                 PictureBox3.Visible = True
@@ -135,7 +135,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.Blue
                 Label3.Text = "HOÀNG GIA"
                 Label3.ForeColor = Color.Red
-                PictureBox1.Load(ThuMuc & "IMAGE\Logo HG new.jpg")
+                PictureBox1.Load(ThuMuc & "Image/Logo HG new.jpg")
             Case 4 'PelraDor
 
                 Label1.BackColor = Color.Yellow
@@ -145,7 +145,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.Green
                 Label3.Text = "THÀNH ĐẠT"
                 Label3.ForeColor = Color.Red
-                PictureBox1.Load(ThuMuc & "IMAGE\Logo Thành Đạt.jpg")
+                PictureBox1.Load(ThuMuc & "Image/Logo Thành Đạt.jpg")
 
             Case 5 'IxleLia
 
@@ -156,7 +156,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.Green
                 Label3.Text = "THÀNH PHÁT"
                 Label3.ForeColor = Color.Red
-                PictureBox1.Load(ThuMuc & "IMAGE\Logo Thành Phát.jpg")
+                PictureBox1.Load(ThuMuc & "Image/Logo Thành Phát.jpg")
             Case 6 'ObveDex
                 Label1.BackColor = Color.SandyBrown
                 Label2.BackColor = Color.SandyBrown
@@ -165,7 +165,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.GreenYellow
                 Label3.Text = "THÁI SƠN"
                 Label3.ForeColor = Color.GreenYellow
-                PictureBox1.Load(ThuMuc & "IMAGE\Logo ObveDex.jpg")
+                PictureBox1.Load(ThuMuc & "Image/Logo ObveDex.jpg")
                 PictureBox1.BackColor = Color.SandyBrown
             Case 7 'TTGDTX
             Case 8 'Co Khi 1
@@ -174,7 +174,7 @@ Public Class Frm_NhapSBD
                 Label2.ForeColor = Color.Blue
                 Label3.Text = "HÙNG VƯƠNG"
                 Label3.ForeColor = Color.Red
-                PictureBox1.Load(ThuMuc & "IMAGE\EltazaLogo.jpg")
+                PictureBox1.Load(ThuMuc & "Image/EltazaLogo.jpg")
         End Select
     End Sub
     ''' <summary>

@@ -790,6 +790,6 @@ Public Class frm_Chinh
 
     Private Sub lab_20DeOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lab_20DeOn.Click
         ' The random review form opens for every class without checking mChon_Hang.
-        Frm_NN.Show()
+        Frm_NhapSBD.Show()
     End Sub
 End Class

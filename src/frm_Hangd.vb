@@ -6,13 +6,15 @@ Public Class frm_HangD
     Dim labTraloi(179) As Label
     Dim butCauHoi(44) As Button '  biến toàn cục chứa các nut  câu hỏi
     Dim CauHH As Byte
+    ' Question count, pass mark and class name of the test; a form for another class sets its own.
+    Protected SoCau As Byte = 45, DiemDat As Byte = 36, TenHang As String = "D"
 
     '----------------------------------------------------------------------------------------------------------
     Public Sub loadCauHoi(ByVal cau As Short) ' nạp ảnh cho câu hỏi 
-        Dim Path As String = Application.StartupPath & "\"
-        ' This builds the path from the question number. For example, 12 gives "Image\600 cau
+        Dim Path As String = Application.StartupPath & "/"
+        ' This builds the path from the question number. For example, 12 gives "Image/600 cau
         ' hoi12.jpg" under the startup folder.
-        pic_CauHoi.Load(Path & "Image\600 cau hoi" & cau & ".jpg")
+        pic_CauHoi.Load(Path & "Image/600 cau hoi" & cau & ".jpg")
     End Sub
     '-----------------------------------------------------------------------------------
     Public Sub TrangThaiCH(ByVal CauHoi As Integer, ByVal TThai As Byte)
@@ -68,7 +70,7 @@ Public Class frm_HangD
         ' This restores the current question from its red focus colour before the grading colours
         ' are laid over it.
         TrangThaiCH(CauHH, 1)
-        For i = 0 To 44
+        For i = 0 To SoCau - 1
             'Phat hien cau liet, xu ly tren an
             '-----------------------------------------------------------------------------------
             For j = 0 To 59
@@ -87,6 +89,7 @@ Public Class frm_HangD
             'Cham diem
 
             nTraLoi = 0
+            mTraLoi(i) = 0
             For j = 0 To 3
                 If txtTraLoi(i * 4 + j).Text = "X" Then
                     nTraLoi = nTraLoi + 1 '  so luong y tra loi
@@ -182,16 +185,16 @@ Public Class frm_HangD
             Frm_KQ.Label6.Visible = True
             Frm_KQ.Label6.Text = "Bạn đã làm sai Câu mất an toàn giao thông nghiêm trọng. Câu số: " & CauLiet
         Else
-            ' A pass needs at least 36 correct out of 45 and no critical question that is wrong,
-            ' blank or multi-marked. The critical check above overrides the count.
-            If Dung < 36 Then
+            ' A pass needs at least DiemDat correct (36 of 45 for D) and no critical question that
+            ' is wrong, blank or multi-marked. The critical check above overrides the count.
+            If Dung < DiemDat Then
                 Frm_KQ.Label4.Text = "Không đạt"
             Else
                 Frm_KQ.Label4.Text = "Đạt"
             End If
         End If
 
-        Frm_KQ.Label5.Text = "D"
+        Frm_KQ.Label5.Text = TenHang
         Frm_KQ.Show()
 
     End Sub
@@ -239,7 +242,7 @@ Public Class frm_HangD
         CauHH = 0
 
         DangLamBai = True
-        For i As Byte = 0 To 179       '   180  textbox
+        For i As Byte = 0 To SoCau * 4 - 1       '   180  textbox
             Dim lab As New Label
             With lab
                 .Name = "labTL_" & i + 1
@@ -282,7 +285,7 @@ Public Class frm_HangD
 
         '----------------------------------------------------------------------------------------------------------
         '_____________________creat Txtbox_TraLoi
-        For i As Byte = 0 To 179  ' creat 180 textbox
+        For i As Byte = 0 To SoCau * 4 - 1  ' creat 180 textbox
             Dim txt As New Label
             With txt
                 .Name = "TxtTL_" & i + 1
@@ -332,7 +335,7 @@ Public Class frm_HangD
         '    create Buton CauHoi  ''''''''''''''''''''''
         '''''''''''''''''''''''''''''''''''''''''''''''
 
-        For i As Byte = 0 To 44   '  create  45  button radio
+        For i As Byte = 0 To SoCau - 1   '  create  45  button radio
             Dim but As New Button
             With but
                 .Name = "bCauhoi" & i + 1
@@ -455,7 +458,7 @@ Public Class frm_HangD
             ' After grading, the same control closes this form and the result forms.
             Me.Close()
             Frm_KQ.Close()
-            Frm_SBDKhac.Close()
+            Frm_NhapSBD.Close()
         End If
     End Sub
 End Class
