@@ -704,7 +704,7 @@ Public Class Frm_ChinhSua
     End Sub
 
     ''' <summary>
-    ''' Opens the critical-question set. Its size by mLietMoto is 20, 50, 55 or 60; any other value
+    ''' Opens the critical-question set. Its size by mLietMoto is 20, 50, 54 or 60; any other value
     ''' keeps the previous mSoCH_Hang.
     ''' </summary>
     Private Sub Lab_60Rot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lab_60Rot.Click
@@ -715,7 +715,7 @@ Public Class Frm_ChinhSua
             Case 2
                 mSoCH_Hang = 50
             Case 3
-                mSoCH_Hang = 55
+                mSoCH_Hang = 54
             Case 4
                 mSoCH_Hang = 60
         End Select

@@ -33,7 +33,7 @@ Public Class NganHangTests
     End Sub
 
     <Fact>
-    Public Sub BrowsingTheCriticalQuestionsShows60ForACarClassAnd20ForA1()
+    Public Sub BrowsingTheCriticalQuestionsShows60ForACarClass20ForA1And54ForA3()
         Dim Menu = My.Forms.Frm_ChinhSua
         Menu.Show()
         Dim f = Xem(Menu.Lab_60Rot, 59)
@@ -45,5 +45,10 @@ Public Class NganHangTests
         Assert.Equal(20, f.List_Cau.Items.Count)
         Assert.Contains(m200Canh(19), mCauLiet)
         KiemTraCau(f, m200Canh(19))
+        Menu.CbBox_ChonHangThi.SelectedItem = "A3"
+        f = Xem(Menu.Lab_60Rot, 53)
+        Assert.Equal("54 Câu hỏi điểm liệt", Menu.Lab_60Rot.Text)
+        Assert.Equal(54, f.List_Cau.Items.Count)
+        KiemTraCau(f, mCauLiet(53))
     End Sub
 End Class
