@@ -242,7 +242,7 @@ Public Class frm_HangD
         CauHH = 0
 
         DangLamBai = True
-        For i As Byte = 0 To SoCau * 4 - 1       '   180  textbox
+        For i As Byte = 0 To SoCau * 4 - 1       '   180  textbox for D
             Dim lab As New Label
             With lab
                 .Name = "labTL_" & i + 1
@@ -285,7 +285,7 @@ Public Class frm_HangD
 
         '----------------------------------------------------------------------------------------------------------
         '_____________________creat Txtbox_TraLoi
-        For i As Byte = 0 To SoCau * 4 - 1  ' creat 180 textbox
+        For i As Byte = 0 To SoCau * 4 - 1  ' creat 180 textbox for D
             Dim txt As New Label
             With txt
                 .Name = "TxtTL_" & i + 1
@@ -335,7 +335,7 @@ Public Class frm_HangD
         '    create Buton CauHoi  ''''''''''''''''''''''
         '''''''''''''''''''''''''''''''''''''''''''''''
 
-        For i As Byte = 0 To SoCau - 1   '  create  45  button radio
+        For i As Byte = 0 To SoCau - 1   '  create  45  button radio for D
             Dim but As New Button
             With but
                 .Name = "bCauhoi" & i + 1
