@@ -255,7 +255,7 @@ Public Class Frm_ChinhSua
     ''' first row. The number of visible labels must stay equal to the caps in ClickChonDe.
     ''' Positions are built from Trai_Khung and Tren_Khung, which are zero until Load sets them.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbBox_ChonHangThi.SelectedIndexChanged
+    Private Sub CbBox_ChonHangThi_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CbBox_ChonHangThi.SelectedIndexChanged
         If CbBox_ChonHangThi.Text = "A1" Then
             mChon_Hang = 1
             mSoCH_Hang = 200
@@ -885,7 +885,7 @@ Public Class Frm_ChinhSua
         ClickChonDe(20)
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBox_Ten.Click
+    Private Sub PicBox_Ten_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicBox_Ten.Click
 
     End Sub
 End Class

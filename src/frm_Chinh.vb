@@ -515,46 +515,42 @@ Public Class frm_Chinh
         End If
     End Sub
 
-    ''' <summary>
-    ''' The handler names do not follow the label numbers. The Handles clause decides which label
-    ''' each one serves, so Label11_Click is bound to Lal_09A2.
-    ''' </summary>
-    Private Sub Label11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_09A2.Click
+    Private Sub Lal_09A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_09A2.Click
         Call TaoDeOnA(mChon_Hang, 9)
         Lal_09A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_10A2.Click
+    Private Sub Lal_10A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_10A2.Click
         Call TaoDeOnA(mChon_Hang, 10)
         Lal_10A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_11A2.Click
+    Private Sub Lal_11A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_11A2.Click
         Call TaoDeOnA(mChon_Hang, 11)
         Lal_11A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_12A2.Click
+    Private Sub Lal_12A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_12A2.Click
         Call TaoDeOnA(mChon_Hang, 12)
         Lal_12A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_13A2.Click
+    Private Sub Lal_13A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_13A2.Click
         Call TaoDeOnA(mChon_Hang, 13)
         Lal_13A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_14A2.Click
+    Private Sub Lal_14A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_14A2.Click
         Call TaoDeOnA(mChon_Hang, 14)
         Lal_14A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_15A2.Click
+    Private Sub Lal_15A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_15A2.Click
         Call TaoDeOnA(mChon_Hang, 15)
         Lal_15A2.BackColor = Color.White
     End Sub
 
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_16A2.Click
+    Private Sub Lal_16A2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Lal_16A2.Click
         Call TaoDeOnA(mChon_Hang, 16)
         Lal_16A2.BackColor = Color.White
     End Sub

@@ -323,7 +323,7 @@ Public Class frm_HangD
             Me.Controls.Add(txt)
             txtTraLoi(i) = txt
 
-            AddHandler txt.Click, AddressOf txttraloi_click '  add event
+            AddHandler txt.Click, AddressOf txtTraLoi_Click '  add event
 
         Next i
 
@@ -363,14 +363,14 @@ Public Class frm_HangD
 
             AddHandler but.KeyPress, AddressOf EventPress
             AddHandler but.GotFocus, AddressOf EventGotFocus
-            AddHandler but.LostFocus, AddressOf EventlostFocus
+            AddHandler but.LostFocus, AddressOf EventLostFocus
         Next i
 
         ' This keeps the background panel behind the generated buttons and boxes.
         Label3.SendToBack()
     End Sub
 
-    Private Sub txttraloi_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTraLoi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim txt As Label = sender
         ' Only the question in focus can be toggled. A click elsewhere first moves focus to that
         ' question's button.
@@ -440,7 +440,7 @@ Public Class frm_HangD
 
     End Sub
 
-    Private Sub EventlostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EventLostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim but As Button
         but = sender
         If DangLamBai = True Then
