@@ -677,7 +677,7 @@ Public Class Frm_ChinhSua
     ''' </summary>
     Private Sub Frm_ChinhSua_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Dim KeyAscii As Char = e.KeyChar
-        If Asc(KeyAscii) = 27 Then        'phim ESC
+        If Asc(KeyAscii) = Keys.Escape Then        'phim ESC
             End
         End If
 

@@ -392,11 +392,10 @@ Public Class frm_HangD
         Dim kqMsg As Byte
         Dim Ktra As Char = e.KeyChar
         Select Case Asc(Ktra)
-            ' Character codes 49 to 52 are the keys 1 to 4, and 27 is Esc.
-            Case 49 To 52
+            Case Keys.D1 To Keys.D4
                 If DangLamBai = True Then
 
-                    Dim yLua As Byte = Asc(Ktra) - 48
+                    Dim yLua As Byte = Asc(Ktra) - Keys.D0
                     ' Keys above the question's option count are ignored.
                     If mSoYTL(mCauHoi(but.Tag.x) - 1) < yLua Then Exit Select
 
@@ -407,12 +406,11 @@ Public Class frm_HangD
                     End If
                 End If  'danglambai
 
-            Case 27 ' esc to TL()
+            Case Keys.Escape ' esc to TL()
                 If DangLamBai = True Then
                     kqMsg = MsgBox("Bạn có thực sự kết thúc không?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Thông báo")
 
-                    ' MsgBox returns 1 for OK.
-                    If kqMsg = 1 Then KetThuc()
+                    If kqMsg = MsgBoxResult.Ok Then KetThuc()
 
                 Else
                     Me.Close()
@@ -453,7 +451,7 @@ Public Class frm_HangD
         If DangLamBai = True Then
             Dim kq As Byte
             kq = MsgBox("Bạn có thực sự kết thúc không?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Thông báo")
-            If kq = 1 Then KetThuc()
+            If kq = MsgBoxResult.Ok Then KetThuc()
         Else
             ' After grading, the same control closes this form and the result forms.
             Me.Close()
