@@ -25,22 +25,22 @@ Module DeOnCacHang
     ''' <summary>
     ''' Shuffles the set already loaded in mCauHoi, but only within three consecutive blocks
     ''' starting at position 0, of sizes Luat, BienBao and SaHinh in that order. The three counts
-    ''' must add up to the set size for mChon_Hang (30, 35, 40 or 45), because the remap reads mDemp
-    ''' for every position up to that size. mDemp is new and all zero on each call. The sum must
-    ''' also stay at or below 45, the size of mDemp; a larger sum throws IndexOutOfRangeException.
+    ''' must add up to the set size for mChon_Hang (30, 35, 40 or 45), because the remap reads mViTri
+    ''' for every position up to that size. mViTri is new and all zero on each call. The sum must
+    ''' also stay at or below 45, the size of mViTri; a larger sum throws IndexOutOfRangeException.
     ''' </summary>
     Sub DaoTTCauHoi(ByVal Luat As Byte, ByVal BienBao As Byte, ByVal SaHinh As Byte) 'Hàm trộn câu hỏi
         Dim i, j As Byte
         Dim t As Boolean
-        ' mDemp holds the target position for each source position, and mDe holds the copy of the
+        ' mViTri holds the target position for each source position, and mDe holds the copy of the
         ' loaded set. 45 slots fit the largest set, and the largest position, 44, fits in a Byte.
-        Dim mDemp(44) As Byte, mDe(44) As Integer
+        Dim mViTri(44) As Byte, mDe(44) As Integer
         ' Seeding from the system timer gives a new order on each run instead of the same Rnd
         ' sequence every time the program starts.
         Randomize()
         ' The first slot of each block is drawn outside its loop because there is nothing earlier
         ' in the block to compare it with.
-        mDemp(0) = Int(Rnd() * Luat) 'Random 16 phần luật
+        mViTri(0) = Int(Rnd() * Luat) 'Random 16 phần luật
         ' Each slot draws from the whole block range and is redrawn until it differs from every
         ' earlier slot in the block. The block therefore always ends as a permutation of 0 to Luat
         ' - 1, with each position used exactly once.
@@ -48,13 +48,13 @@ Module DeOnCacHang
 1:          t = False
             ' Rnd is below 1 and Int floors, so the value lies in 0 to Luat - 1; with Luat = 16
             ' that is 0 to 15.
-            mDemp(i) = Int(Rnd() * Luat)
+            mViTri(i) = Int(Rnd() * Luat)
             For j = 0 To i - 1
-                If mDemp(j) = mDemp(i) Then
+                If mViTri(j) = mViTri(i) Then
                     t = True
                 End If
             Next j
-            ' On a repeat only mDemp(i) is redrawn. The jump goes back to the label inside the
+            ' On a repeat only mViTri(i) is redrawn. The jump goes back to the label inside the
             ' loop body, so i does not advance and earlier slots keep their values. There is no
             ' cap on retries. A block of n slots needs about n times the n-th harmonic number
             ' draws on average, for example about 86 draws for the 23-slot block used by BoDeD.
@@ -62,18 +62,18 @@ Module DeOnCacHang
         Next i
         ' Int(Luat + Rnd() * BienBao) has the same range as the loop's Int(Rnd() * BienBao) +
         ' Luat, because Luat is a whole number: Luat to Luat + BienBao - 1.
-        mDemp(Luat) = Int(Luat + Rnd() * BienBao) 'Random 9 phần biển báo
+        mViTri(Luat) = Int(Luat + Rnd() * BienBao) 'Random 9 phần biển báo
         ' A block of one slot is already complete from the line above, and this loop then does not
         ' run.
         For i = Luat + 1 To Luat + BienBao - 1
 2:          t = False
             ' Shifted by Luat so the second block draws only its own positions; with 16 and 9 that
             ' is 16 to 24.
-            mDemp(i) = Int(Rnd() * BienBao) + Luat
+            mViTri(i) = Int(Rnd() * BienBao) + Luat
             ' The duplicate check starts at Luat, not 0. Every value in this block is at least
             ' Luat, so it can never clash with the first block.
             For j = Luat To i - 1
-                If mDemp(j) = mDemp(i) Then
+                If mViTri(j) = mViTri(i) Then
                     t = True
                 End If
             Next j
@@ -81,15 +81,15 @@ Module DeOnCacHang
         Next i
         ' The third block covers Luat + BienBao up to Luat + BienBao + SaHinh - 1; with 15, 9 and
         ' 6 that is 24 to 29.
-        mDemp(Luat + BienBao) = Int(BienBao + Luat + Rnd() * SaHinh) 'Random 10 phần sa hình
+        mViTri(Luat + BienBao) = Int(BienBao + Luat + Rnd() * SaHinh) 'Random 10 phần sa hình
         For i = Luat + BienBao + 1 To Luat + BienBao + SaHinh - 1
 3:          t = False
             ' With 15, 10 and 5 this draws from 25 to 29 only.
-            mDemp(i) = Int(Rnd() * SaHinh) + BienBao + Luat
+            mViTri(i) = Int(Rnd() * SaHinh) + BienBao + Luat
             ' The check starts at Luat + BienBao for the same reason: values here cannot equal
             ' anything in the first two blocks.
             For j = Luat + BienBao To i - 1
-                If mDemp(j) = mDemp(i) Then
+                If mViTri(j) = mViTri(i) Then
                     t = True
                 End If
             Next j
@@ -112,32 +112,32 @@ Module DeOnCacHang
                 Next i
                 For i = 0 To 29
                     ' This is a scatter: the question loaded at position i moves to position
-                    ' mDemp(i). For example, if mDemp(0) = 3, the first loaded question is shown
-                    ' fourth. mDemp maps each block onto itself, so a question never leaves its
+                    ' mViTri(i). For example, if mViTri(0) = 3, the first loaded question is shown
+                    ' fourth. mViTri maps each block onto itself, so a question never leaves its
                     ' block. With counts 16, 9, 5, positions 0–15 trade only among themselves, as
                     ' do 16–24 and 25–29.
-                    mCauHoi(mDemp(i)) = mDe(i)
+                    mCauHoi(mViTri(i)) = mDe(i)
                 Next i
             Case 5
                 For i = 0 To 34
                     mDe(i) = mCauHoi(i)
                 Next i
                 For i = 0 To 34
-                    mCauHoi(mDemp(i)) = mDe(i)
+                    mCauHoi(mViTri(i)) = mDe(i)
                 Next i
             Case 6
                 For i = 0 To 39
                     mDe(i) = mCauHoi(i)
                 Next i
                 For i = 0 To 39
-                    mCauHoi(mDemp(i)) = mDe(i)
+                    mCauHoi(mViTri(i)) = mDe(i)
                 Next i
             Case 7
                 For i = 0 To 44
                     mDe(i) = mCauHoi(i)
                 Next i
                 For i = 0 To 44
-                    mCauHoi(mDemp(i)) = mDe(i)
+                    mCauHoi(mViTri(i)) = mDe(i)
                 Next i
         End Select
     End Sub
@@ -491,7 +491,7 @@ Module DeOnCacHang
             mCauHoi(i) = mHaiNam_D(i, Deso - 1)
         Next i
         ' One split serves all 15 sets: rows 0–22, 23–36 and 37–44, adding up to 45, the full size
-        ' of mDemp.
+        ' of mViTri.
         DaoTTCauHoi(23, 14, 8)
     End Sub
     ''' <summary>
